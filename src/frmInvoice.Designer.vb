@@ -1,6 +1,21 @@
 Partial Class frmInvoice
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1919,5 +1934,184 @@ Partial Class frmInvoice
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents InvoiceMainBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Excel_Billing_Software_DB1DataSet As ExcelWorkbook6.Excel_Billing_Software_DB1DataSet
+    Friend WithEvents InvoicePaymentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents gridInvoice As System.Windows.Forms.DataGridView
+    Friend WithEvents InvoiceNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents InvoiceDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DueDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PONoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerCompanyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesRepDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrandTotalDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PaymentStatusDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend Shadows WithEvents CompanyName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesRep As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RefNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PrimaryLanguage As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SecondaryLanguage As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cmbRecordsBy As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents panelOperator As System.Windows.Forms.Panel
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tlbSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents panelOperatorField As System.Windows.Forms.Panel
+    Friend WithEvents cmbOperator As System.Windows.Forms.ComboBox
+    Friend WithEvents panelContains As System.Windows.Forms.Panel
+    Friend WithEvents cmbContains As System.Windows.Forms.ComboBox
+    Friend WithEvents panelBetween As System.Windows.Forms.Panel
+    Friend WithEvents panelTo As System.Windows.Forms.Panel
+    Friend WithEvents cmbTo As System.Windows.Forms.ComboBox
+    Friend WithEvents panelFrom As System.Windows.Forms.Panel
+    Friend WithEvents cmbFrom As System.Windows.Forms.ComboBox
+    Friend WithEvents panelSearchBy As System.Windows.Forms.Panel
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents panelDate As System.Windows.Forms.Panel
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents cmbFilter As System.Windows.Forms.ComboBox
+    Friend WithEvents panelDuration As System.Windows.Forms.Panel
+    Friend WithEvents cmbDuration As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents dateTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents dateFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents InvoiceMainTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceMainTableAdapter
+    Friend WithEvents TableAdapterManager As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents InvoiceBodyTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceBodyTableAdapter
+    Friend WithEvents InvoiceFieldsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceFieldsTableAdapter
+    Friend WithEvents InvoicePaymentTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoicePaymentTableAdapter
+    Friend WithEvents InvoiceShipmentTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceShipmentTableAdapter
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents tabInvoice As System.Windows.Forms.TabControl
+    Friend WithEvents search As System.Windows.Forms.TabPage
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents panelFilter As System.Windows.Forms.Panel
+    Friend WithEvents chkClearFilter As System.Windows.Forms.CheckBox
+    Friend WithEvents chkExclude As System.Windows.Forms.CheckBox
+    Friend WithEvents NameListBox As System.Windows.Forms.ListBox
+    Friend WithEvents ClientsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents btnFilterList As System.Windows.Forms.Button
+    Friend WithEvents btnModify As System.Windows.Forms.Button
+    Friend WithEvents btnResetFilter As System.Windows.Forms.Button
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents edit As System.Windows.Forms.TabPage
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateInvoice As System.Windows.Forms.Button
+    Friend WithEvents btnLoadInvoice As System.Windows.Forms.Button
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbInvoice As System.Windows.Forms.ToolStripButton
+    Friend WithEvents panelInvoice As System.Windows.Forms.Panel
+    Friend WithEvents txtInvoiceID As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompany As System.Windows.Forms.TextBox
+    Friend WithEvents dateDue As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dateInvoice As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtRefNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtSalesRep As System.Windows.Forms.TextBox
+    Friend WithEvents txtPO As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl4 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents bnFields As System.Windows.Forms.BindingNavigator
+    Friend WithEvents tlbFieldAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbFieldEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbFieldDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents gridFields As System.Windows.Forms.DataGridView
+    Friend WithEvents NameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FixDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ValueDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Plus As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents InvoiceFieldsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lstLanguagePri As System.Windows.Forms.ListBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents lstLanguageSec As System.Windows.Forms.ListBox
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents bnItem As System.Windows.Forms.BindingNavigator
+    Friend WithEvents tlbItemAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbItemEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbItemDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents gridItems As System.Windows.Forms.DataGridView
+    Friend WithEvents ItemsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantitiesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UnitPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents InvoiceBodyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents bnShipment As System.Windows.Forms.BindingNavigator
+    Friend WithEvents tlbShipAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbShipEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbShipDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents gridShipment As System.Windows.Forms.DataGridView
+    Friend WithEvents ShipmentTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ShipmentDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ShippingChargeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ShipmentStatusDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents InvoiceShipmentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents bnPayment As System.Windows.Forms.BindingNavigator
+    Friend WithEvents tlbPayAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbPayEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbPayDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents gridPayment As System.Windows.Forms.DataGridView
+    Friend WithEvents PaymentModeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PaymentDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TotalPaymentDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PaidAmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BalanceDueDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblShippingCharge As System.Windows.Forms.Label
+    Friend WithEvents lblDiscountAmount As System.Windows.Forms.Label
+    Friend WithEvents lblTaxAmount As System.Windows.Forms.Label
+    Friend WithEvents lblSubTotal As System.Windows.Forms.Label
+    Friend WithEvents lblBalanceDue As System.Windows.Forms.Label
+    Friend WithEvents lblPayTotal As System.Windows.Forms.Label
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents panelClient As System.Windows.Forms.Panel
+    Friend WithEvents txtClientID As System.Windows.Forms.TextBox
+    Friend WithEvents txtClientCity As System.Windows.Forms.TextBox
+    Friend WithEvents txtClientEmail As System.Windows.Forms.TextBox
+    Friend WithEvents txtClientState As System.Windows.Forms.TextBox
+    Friend WithEvents txtClientAddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtClientContact As System.Windows.Forms.TextBox
+    Friend WithEvents txtContactPerson As System.Windows.Forms.TextBox
+    Friend WithEvents txtClientZipCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtClientName As System.Windows.Forms.TextBox
+    Friend WithEvents btnCloseIt As System.Windows.Forms.Button
+    Friend WithEvents ShipmentModeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PaymentModeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SalesPersonalsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PaymentModeTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.PaymentModeTableAdapter
+    Friend WithEvents ShipmentModeTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.ShipmentModeTableAdapter
+    Friend WithEvents ClientsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.ClientsTableAdapter
+    Friend WithEvents CompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CompanyTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.CompanyTableAdapter
+    Friend WithEvents SalesPersonalsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.SalesPersonalsTableAdapter
 
 End Class

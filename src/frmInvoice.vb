@@ -3,6 +3,9 @@ Public Class frmInvoice
     ' The invoice that Load & Close hands to the caller.
     Public ReadOnly Property InvoiceNo As Long
 
+    ' Set while the totals are worked out or the child rows are read, when a change of a child row needs no new totals.
+    Private workingOut As Boolean
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -108,6 +111,135 @@ Public Class frmInvoice
         ShowCount()
     End Sub
 
+    Private Sub btnModify_Click(sender As Object, e As EventArgs) Handles btnModify.Click
+        If InvoiceMainBindingSource.Current Is Nothing Then
+            lblStatus.Text = "Select an invoice first."
+        Else
+            tabInvoice.SelectedTab = edit
+        End If
+    End Sub
+
+    Private Sub tabInvoice_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabInvoice.SelectedIndexChanged
+        If tabInvoice.SelectedTab Is edit Then ShowInvoice()
+    End Sub
+
+    Private Sub Back_Click(sender As Object, e As EventArgs) Handles Button2.Click, tlbInvoice.Click
+        tabInvoice.SelectedTab = search
+    End Sub
+
+    ' Reads the child rows of the current invoice, and of no other.
+    Private Sub ShowInvoice()
+        Dim invoice As DataRowView = InvoiceMainBindingSource.Current
+        Dim invoiceNo = If(invoice?("InvoiceNo"), 0)
+        workingOut = True
+        InvoiceBodyTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoiceBody, invoiceNo)
+        InvoiceFieldsTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoiceFields, invoiceNo)
+        InvoiceShipmentTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoiceShipment, invoiceNo)
+        InvoicePaymentTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoicePayment, invoiceNo)
+        workingOut = False
+    End Sub
+
+    Private ReadOnly Property ChildGrids As DataGridView()
+        Get
+            Return {gridItems, gridShipment, gridPayment, gridFields}
+        End Get
+    End Property
+
+    ' The grid beside a navigator's button.
+    Private Shared Function GridOf(button As Object) As DataGridView
+        Return CType(button, ToolStripItem).Owner.Parent.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    Private Sub AddRow_Click(sender As Object, e As EventArgs) Handles tlbItemAdd.Click, tlbShipAdd.Click, tlbPayAdd.Click, tlbFieldAdd.Click
+        Dim invoice As DataRowView = InvoiceMainBindingSource.Current
+        If invoice Is Nothing Then Return
+        Dim grid = GridOf(sender), source As BindingSource = grid.DataSource
+        Dim row = Excel_Billing_Software_DB1DataSet.Tables(source.DataMember).NewRow()
+        row("InvoiceNo") = invoice("InvoiceNo")
+        If source Is InvoicePaymentBindingSource Then row("TotalPayment") = invoice("TotalBalanceDue")
+        row.Table.Rows.Add(row)
+        grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(0)
+        StartEdit(grid)
+    End Sub
+
+    Private Sub EditRow_Click(sender As Object, e As EventArgs) Handles tlbItemEdit.Click, tlbShipEdit.Click, tlbPayEdit.Click, tlbFieldEdit.Click
+        Dim grid = GridOf(sender)
+        If grid.CurrentRow IsNot Nothing Then StartEdit(grid)
+    End Sub
+
+    ' Mono keeps each column read-only where the grid was; the columns follow the grid as they do on .NET.
+    Private Sub StartEdit(grid As DataGridView)
+        grid.ReadOnly = False
+        For Each column As DataGridViewColumn In grid.Columns
+            column.ReadOnly = False
+        Next
+        grid.Focus()
+        grid.BeginEdit(True)
+    End Sub
+
+    Private Sub DeleteRow_Click(sender As Object, e As EventArgs) Handles tlbItemDel.Click, tlbShipDel.Click, tlbPayDel.Click, tlbFieldDel.Click
+        Dim source As BindingSource = GridOf(sender).DataSource
+        If source.Current IsNot Nothing Then source.RemoveCurrent()
+    End Sub
+
+    ' A child row is left when its grid's position moves: the grid is read-only again.
+    Private Sub ChildRow_Left(sender As Object, e As EventArgs) Handles InvoiceBodyBindingSource.PositionChanged, InvoiceShipmentBindingSource.PositionChanged, InvoicePaymentBindingSource.PositionChanged, InvoiceFieldsBindingSource.PositionChanged
+        For Each grid In ChildGrids
+            If grid.DataSource Is sender Then grid.ReadOnly = True
+        Next
+    End Sub
+
+    ' Works the current invoice's totals out again from its child rows, after any change of one.
+    Private Sub WorkOutTotals() Handles InvoiceBodyBindingSource.ListChanged, InvoiceFieldsBindingSource.ListChanged, InvoiceShipmentBindingSource.ListChanged, InvoicePaymentBindingSource.ListChanged,
+            gridItems.CellEndEdit, gridShipment.CellEndEdit, gridPayment.CellEndEdit, gridFields.CellEndEdit
+        Dim invoice As DataRowView = InvoiceMainBindingSource.Current
+        If invoice Is Nothing OrElse workingOut Then Return
+        workingOut = True
+        Dim subTotal = 0D, tax = 0D, discount = 0D, shipment = 0D, paid = 0D
+        For Each item As DataRowView In InvoiceBodyBindingSource.List
+            SetValue(item.Row, "Amount", Number(item("Quantities")) * Number(item("UnitPrice")))
+            subTotal += item("Amount")
+        Next
+        For Each field As DataRowView In InvoiceFieldsBindingSource.List
+            If Not field("Fix").Equals(True) Then SetValue(field.Row, "Value", subTotal * Number(field("Rate")) / 100)
+            If field("Plus").Equals(True) Then tax += Number(field("Value")) Else discount += Number(field("Value"))
+        Next
+        For Each shipping As DataRowView In InvoiceShipmentBindingSource.List
+            shipment += Number(shipping("ShippingCharge"))
+        Next
+        For Each payment As DataRowView In InvoicePaymentBindingSource.List
+            SetValue(payment.Row, "BalanceDue", Number(payment("TotalPayment")) - Number(payment("PaidAmount")))
+            paid += Number(payment("PaidAmount"))
+        Next
+        Dim grandTotal = subTotal + tax - discount + shipment
+        SetValue(invoice.Row, "SubTotal", subTotal)
+        SetValue(invoice.Row, "TaxAmount", tax)
+        SetValue(invoice.Row, "DiscountAmount", discount)
+        SetValue(invoice.Row, "ShipmentAmount", shipment)
+        SetValue(invoice.Row, "GrandTotal", grandTotal)
+        SetValue(invoice.Row, "TotalPaidAmount", paid)
+        SetValue(invoice.Row, "TotalBalanceDue", grandTotal - paid)
+        SetValue(invoice.Row, "PaymentStatus", If(grandTotal - paid <= 0, "Paid", If(paid > 0, "Partial", "Unpaid")))
+        InvoiceMainBindingSource.ResetBindings(False)
+        workingOut = False
+    End Sub
+
+    Private Sub btnUpdateInvoice_Click(sender As Object, e As EventArgs) Handles btnUpdateInvoice.Click
+        For Each grid In ChildGrids
+            grid.EndEdit()
+            CType(grid.DataSource, BindingSource).EndEdit()
+        Next
+        InvoiceMainBindingSource.EndEdit()
+        TableAdapterManager.UpdateAll(Excel_Billing_Software_DB1DataSet)
+        ShowInvoice()
+    End Sub
+
+    ' Hands the current invoice to the caller; the button's DialogResult closes the dialog.
+    Private Sub LoadInvoice_Click(sender As Object, e As EventArgs) Handles Button1.Click, btnLoadInvoice.Click
+        Dim invoice As DataRowView = InvoiceMainBindingSource.Current
+        If invoice IsNot Nothing Then _InvoiceNo = invoice("InvoiceNo")
+    End Sub
+
     Private Sub ShowCount()
         lblStatus.Text = $"{InvoiceMainBindingSource.Count} of {Excel_Billing_Software_DB1DataSet.InvoiceMain.Rows.Count} invoices"
     End Sub
@@ -115,6 +247,14 @@ Public Class frmInvoice
     Private Shared Function Quoted(value As String) As String
         Return "'" & value.Replace("'", "''") & "'"
     End Function
+
+    Private Shared Function Number(value As Object) As Decimal
+        Return If(IsDBNull(value), 0D, CDec(value))
+    End Function
+
+    Private Shared Sub SetValue(row As DataRow, column As String, value As Object)
+        If Not value.Equals(row(column)) Then row(column) = value
+    End Sub
 
     Private Shared Function DateLiteral(value As Date) As String
         Return "#" & value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & "#"

@@ -1,0 +1,187 @@
+Public Class InvoiceTests
+    Implements IDisposable
+
+    Private ReadOnly dialog As frmInvoice
+
+    ' Invoice 1001: items 2 x 50 and 4 x 25, VAT 5 % added, a fixed discount of 5, shipping 15, 100 paid of 220.
+    Public Sub New()
+        NewDatabase()
+        Execute("INSERT INTO InvoiceBody(InvoiceNo, Items, Quantities, UnitPrice, Amount) VALUES (1001, 'Widget', 2, 50, 100), (1001, 'Gadget', 4, 25, 100), (1002, 'Service', 1, 50, 50)")
+        Execute("INSERT INTO InvoiceFields(InvoiceNo, Name, Fix, Rate, Value, Plus) VALUES (1001, 'VAT', 0, 5, 10, 1), (1001, 'Loyalty', 1, 0, 5, 0)")
+        Execute("INSERT INTO InvoiceShipment(InvoiceNo, ShipmentType, ShippingCharge) VALUES (1001, 'Courier', 15)")
+        Execute("INSERT INTO InvoicePayment(InvoiceNo, PaymentMode, TotalPayment, PaidAmount, BalanceDue) VALUES (1001, 'Cash', 220, 100, 120)")
+        Execute("UPDATE InvoiceMain SET SubTotal = 200, TaxAmount = 10, DiscountAmount = 5, ShipmentAmount = 15, TotalPaidAmount = 100, TotalBalanceDue = 120 WHERE InvoiceNo = 1001")
+        dialog = OpenDialog()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        dialog.Dispose()
+    End Sub
+
+    Private Function Invoice(column As String) As Object
+        Return CType(dialog.InvoiceMainBindingSource.Current, DataRowView)(column)
+    End Function
+
+    Private Sub Modify(position As Integer)
+        dialog.InvoiceMainBindingSource.Position = position
+        dialog.btnModify.PerformClick()
+    End Sub
+
+    ' Types a value into a cell of the grid's current row, as the user does.
+    Private Sub Type(grid As DataGridView, column As String, text As String)
+        grid.CurrentCell = grid.CurrentRow.Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column).Index)
+        Assert.True(grid.IsCurrentCellInEditMode OrElse grid.BeginEdit(True))
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
+    Private Function Cells(grid As DataGridView, column As String) As String
+        Return String.Join(",", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells(column).Value))
+    End Function
+
+    <Fact>
+    Public Sub OpensTheCurrentInvoiceWithOnlyItsOwnRows()
+        Modify(1)
+        Assert.Same(dialog.edit, dialog.tabInvoice.SelectedTab)
+        Assert.Equal("1002", dialog.txtInvoiceID.Text)
+        Assert.Equal("Service", Cells(dialog.gridItems, "ItemsDataGridViewTextBoxColumn"))
+        Assert.Equal(0, dialog.gridPayment.Rows.Count)
+        dialog.Button2.PerformClick()
+        Modify(0)
+        Assert.Equal("Widget,Gadget", Cells(dialog.gridItems, "ItemsDataGridViewTextBoxColumn"))
+    End Sub
+
+    <Fact>
+    Public Sub ModifyWithoutAnInvoiceAsksForOne()
+        dialog.InvoiceMainBindingSource.Filter = "InvoiceNo = 0"
+        dialog.btnModify.PerformClick()
+        Assert.Equal("Select an invoice first.", dialog.lblStatus.Text)
+        Assert.Same(dialog.search, dialog.tabInvoice.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub BackReturnsToTheSearchTab()
+        For Each back As Object In {dialog.Button2, dialog.tlbInvoice}
+            Modify(0)
+            back.PerformClick()
+            Assert.Same(dialog.search, dialog.tabInvoice.SelectedTab)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AddsEditsAndDeletesAnItemWithTheTotals()
+        Modify(0)
+        Dim grid = dialog.gridItems
+        dialog.tlbItemAdd.PerformClick()
+        Type(grid, "Items", "Bolt")
+        Type(grid, "Quantities", "3")
+        Type(grid, "UnitPrice", "10")
+        Assert.Equal(1001L, grid.CurrentRow.DataBoundItem("InvoiceNo"))
+        Assert.Equal("100,100,30", Cells(grid, "AmountDataGridViewTextBoxColumn"))
+        Assert.Equal(230D, Invoice("SubTotal"))
+        Assert.Equal(11.5D, Invoice("TaxAmount"))
+        Assert.Equal(251.5D, Invoice("GrandTotal"))
+        Assert.Equal("251.5", dialog.lblPayTotal.Text)
+
+        dialog.InvoiceBodyBindingSource.Position = 0
+        Assert.True(grid.ReadOnly)
+        dialog.tlbItemEdit.PerformClick()
+        Type(grid, "Quantities", "1")
+        Assert.Equal(180D, Invoice("SubTotal"))
+
+        dialog.tlbItemDel.PerformClick()
+        Assert.Equal("Gadget,Bolt", Cells(grid, "ItemsDataGridViewTextBoxColumn"))
+        Assert.Equal(130D, Invoice("SubTotal"))
+    End Sub
+
+    <Fact>
+    Public Sub AddsAShipment()
+        Modify(0)
+        dialog.tlbShipAdd.PerformClick()
+        Type(dialog.gridShipment, "ShippingCharge", "10")
+        Assert.Equal(25D, Invoice("ShipmentAmount"))
+        Assert.Equal(230D, Invoice("GrandTotal"))
+    End Sub
+
+    <Fact>
+    Public Sub AddsAPaymentOfTheBalanceDue()
+        Modify(0)
+        dialog.tlbPayAdd.PerformClick()
+        Assert.Equal(120D, dialog.gridPayment.CurrentRow.DataBoundItem("TotalPayment"))
+        Type(dialog.gridPayment, "PaidAmount", "120")
+        Assert.Equal(0D, dialog.gridPayment.CurrentRow.DataBoundItem("BalanceDue"))
+        Assert.Equal(220D, Invoice("TotalPaidAmount"))
+        Assert.Equal(0D, Invoice("TotalBalanceDue"))
+        Assert.Equal("Paid", Invoice("PaymentStatus"))
+        Assert.Equal("0", dialog.lblBalanceDue.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("0", "Unpaid")>
+    <InlineData("219", "Partial")>
+    <InlineData("220", "Paid")>
+    Public Sub ThePaidAmountSetsTheStatus(paid As String, status As String)
+        Modify(0)
+        dialog.tlbPayEdit.PerformClick()
+        Type(dialog.gridPayment, "PaidAmount", paid)
+        Assert.Equal(status, Invoice("PaymentStatus"))
+    End Sub
+
+    <Fact>
+    Public Sub AddsATaxAndADiscountLine()
+        Modify(0)
+        Dim grid = dialog.gridFields
+        dialog.tlbFieldAdd.PerformClick()
+        Type(grid, "Rate", "10")
+        Type(grid, "Plus", "True")
+        dialog.tlbFieldAdd.PerformClick()
+        Type(grid, "Fix", "True")
+        Type(grid, "Value", "7")
+        Type(grid, "Plus", "False")
+        Assert.Equal("10,5,20,7", Cells(grid, "ValueDataGridViewTextBoxColumn"))
+        Assert.Equal(30D, Invoice("TaxAmount"))
+        Assert.Equal(12D, Invoice("DiscountAmount"))
+        Assert.Equal(233D, Invoice("GrandTotal"))
+    End Sub
+
+    <Fact>
+    Public Sub AFixedValueStaysWhereARateFollowsTheSubTotal()
+        Modify(0)
+        dialog.tlbItemEdit.PerformClick()
+        Type(dialog.gridItems, "Quantities", "4")
+        Assert.Equal("15,5", Cells(dialog.gridFields, "ValueDataGridViewTextBoxColumn"))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateWritesTheInvoiceAndReadsItsRowsBack()
+        Modify(0)
+        dialog.tlbItemAdd.PerformClick()
+        Type(dialog.gridItems, "Quantities", "3")
+        Type(dialog.gridItems, "UnitPrice", "10")
+        Assert.Equal(0L, Execute("SELECT COUNT(*) FROM InvoiceBody WHERE Amount = 30"))
+        dialog.btnUpdateInvoice.PerformClick()
+        Assert.Equal(1L, Execute("SELECT COUNT(*) FROM InvoiceBody WHERE InvoiceNo = 1001 AND Amount = 30"))
+        Assert.Equal(251.5D, CDec(Execute("SELECT GrandTotal FROM InvoiceMain WHERE InvoiceNo = 1001")))
+        Assert.Equal(Execute("SELECT MAX(ID) FROM InvoiceBody"), dialog.gridItems.Rows(2).DataBoundItem("ID"))
+    End Sub
+
+    <Fact>
+    Public Sub ADeletedRowIsGoneFromTheDatabaseAfterUpdate()
+        Modify(0)
+        dialog.tlbShipDel.PerformClick()
+        dialog.btnUpdateInvoice.PerformClick()
+        Assert.Equal(0L, Execute("SELECT COUNT(*) FROM InvoiceShipment"))
+    End Sub
+
+    <Fact>
+    Public Sub LoadAndCloseHandsTheInvoiceToTheCaller()
+        Dim caller As New frmInvoice()
+        AddHandler caller.Shown, Sub()
+                                     caller.InvoiceMainBindingSource.Position = 2
+                                     caller.Button1.PerformClick()
+                                 End Sub
+        caller.ShowDialog()
+        Assert.Equal(1003L, caller.InvoiceNo)
+        caller.Dispose()
+    End Sub
+End Class

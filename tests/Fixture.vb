@@ -7,7 +7,9 @@ Public Module Fixture
         IO.Directory.CreateDirectory(folder)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
         Execute(IO.File.ReadAllText("Excel_Billing_Software_DB1.sql"))
-        Execute("INSERT INTO Clients(Name) VALUES ('Acme Ltd'), ('Blue Sky'), ('O''Brien')")
+        For Each client In {"Acme Ltd", "Blue Sky", "O'Brien"}
+            Execute("INSERT INTO Clients(Name) VALUES (@p0)", client)
+        Next
         AddInvoice(1001, #2026-11-02#, "Acme Ltd", 220D, "Partial")
         AddInvoice(1002, #2026-12-10#, "Blue Sky", 50D, "Unpaid")
         AddInvoice(1003, #2026-10-15#, "O'Brien", 300D, "Paid")

@@ -6,11 +6,16 @@ Public Class InvoiceTests
     ' Invoice 1001: items 2 x 50 and 4 x 25, VAT 5 % added, a fixed discount of 5, shipping 15, 100 paid of 220.
     Public Sub New()
         NewDatabase()
-        Execute("INSERT INTO InvoiceBody(InvoiceNo, Items, Quantities, UnitPrice, Amount) VALUES (1001, 'Widget', 2, 50, 100), (1001, 'Gadget', 4, 25, 100), (1002, 'Service', 1, 50, 50)")
-        Execute("INSERT INTO InvoiceFields(InvoiceNo, Name, Fix, Rate, Value, Plus) VALUES (1001, 'VAT', 0, 5, 10, 1), (1001, 'Loyalty', 1, 0, 5, 0)")
-        Execute("INSERT INTO InvoiceShipment(InvoiceNo, ShipmentType, ShippingCharge) VALUES (1001, 'Courier', 15)")
-        Execute("INSERT INTO InvoicePayment(InvoiceNo, PaymentMode, TotalPayment, PaidAmount, BalanceDue) VALUES (1001, 'Cash', 220, 100, 120)")
-        Execute("UPDATE InvoiceMain SET SubTotal = 200, TaxAmount = 10, DiscountAmount = 5, ShipmentAmount = 15, TotalPaidAmount = 100, TotalBalanceDue = 120 WHERE InvoiceNo = 1001")
+        For Each item In {(1001, "Widget", 2, 50), (1001, "Gadget", 4, 25), (1002, "Service", 1, 50)}
+            Execute("INSERT INTO InvoiceBody(InvoiceNo, Items, Quantities, UnitPrice, Amount) VALUES (@p0, @p1, @p2, @p3, @p2 * @p3)", item.Item1, item.Item2, item.Item3, item.Item4)
+        Next
+        Dim field = "INSERT INTO InvoiceFields(InvoiceNo, Name, Fix, Rate, Value, Plus) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)"
+        Execute(field, 1001, "VAT", False, 5, 10, True)
+        Execute(field, 1001, "Loyalty", True, 0, 5, False)
+        Execute("INSERT INTO InvoiceShipment(InvoiceNo, ShipmentType, ShippingCharge) VALUES (@p0, @p1, @p2)", 1001, "Courier", 15)
+        Execute("INSERT INTO InvoicePayment(InvoiceNo, PaymentMode, TotalPayment, PaidAmount, BalanceDue) VALUES (@p0, @p1, @p2, @p3, @p4)", 1001, "Cash", 220, 100, 120)
+        Execute("UPDATE InvoiceMain SET SubTotal = @p0, TaxAmount = @p1, DiscountAmount = @p2, ShipmentAmount = @p3, TotalPaidAmount = @p4, TotalBalanceDue = @p5 WHERE InvoiceNo = @p6",
+                200, 10, 5, 15, 100, 120, 1001)
         dialog = OpenDialog()
     End Sub
 
@@ -158,10 +163,11 @@ Public Class InvoiceTests
         dialog.tlbItemAdd.PerformClick()
         Type(dialog.gridItems, "Quantities", "3")
         Type(dialog.gridItems, "UnitPrice", "10")
-        Assert.Equal(0L, Execute("SELECT COUNT(*) FROM InvoiceBody WHERE Amount = 30"))
+        Dim saved = "SELECT COUNT(*) FROM InvoiceBody WHERE InvoiceNo = @p0 AND Amount = @p1"
+        Assert.Equal(0L, Execute(saved, 1001, 30))
         dialog.btnUpdateInvoice.PerformClick()
-        Assert.Equal(1L, Execute("SELECT COUNT(*) FROM InvoiceBody WHERE InvoiceNo = 1001 AND Amount = 30"))
-        Assert.Equal(251.5D, CDec(Execute("SELECT GrandTotal FROM InvoiceMain WHERE InvoiceNo = 1001")))
+        Assert.Equal(1L, Execute(saved, 1001, 30))
+        Assert.Equal(251.5D, CDec(Execute("SELECT GrandTotal FROM InvoiceMain WHERE InvoiceNo = @p0", 1001)))
         Assert.Equal(Execute("SELECT MAX(ID) FROM InvoiceBody"), dialog.gridItems.Rows(2).DataBoundItem("ID"))
     End Sub
 

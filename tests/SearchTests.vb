@@ -5,7 +5,7 @@ Public Class SearchTests
 
     Public Sub New()
         NewDatabase()
-        Execute("INSERT INTO InvoiceMain(InvoiceNo, InvoiceDate, DueDate, CustomerCompany, GrandTotal) VALUES (1004, '2026-11-20', '2026-12-20', 'Acme Ltd', 20)")
+        AddInvoice(1004, #2026-11-20#, "Acme Ltd", 20D, "Unpaid")
         dialog = OpenDialog()
     End Sub
 

@@ -189,7 +189,8 @@ Public Class frmInvoice
         Next
     End Sub
 
-    ' Works the current invoice's totals out again from its child rows, after any change of one.
+    ' Works the current invoice's totals out again from its child rows, after any change of one: a row added
+    ' or deleted, or a cell typed into (a typed row is committed only when it is left).
     Private Sub WorkOutTotals() Handles InvoiceBodyBindingSource.ListChanged, InvoiceFieldsBindingSource.ListChanged, InvoiceShipmentBindingSource.ListChanged, InvoicePaymentBindingSource.ListChanged,
             gridItems.CellEndEdit, gridShipment.CellEndEdit, gridPayment.CellEndEdit, gridFields.CellEndEdit
         Dim invoice As DataRowView = InvoiceMainBindingSource.Current
@@ -220,6 +221,7 @@ Public Class frmInvoice
         SetValue(invoice.Row, "TotalPaidAmount", paid)
         SetValue(invoice.Row, "TotalBalanceDue", grandTotal - paid)
         SetValue(invoice.Row, "PaymentStatus", If(grandTotal - paid <= 0, "Paid", If(paid > 0, "Partial", "Unpaid")))
+        ' Mono's bound labels do not follow a changed row by themselves.
         InvoiceMainBindingSource.ResetBindings(False)
         workingOut = False
     End Sub

@@ -51,6 +51,8 @@ Public Class frmInvoice
         If filter = "" Then
             lblStatus.Text = "Enter a value to search for."
         Else
+            ' From the first row, since Mono keeps a position past the end of a narrowed list.
+            InvoiceMainBindingSource.Position = 0
             InvoiceMainBindingSource.Filter = filter
             ShowCount()
         End If
@@ -102,6 +104,8 @@ Public Class frmInvoice
     Private Sub btnFilterList_Click(sender As Object, e As EventArgs) Handles btnFilterList.Click
         Dim filter = $"CustomerCompany {If(chkExclude.Checked, "<>", "=")} {Quoted(NameListBox.Text)}"
         If Not chkClearFilter.Checked AndAlso InvoiceMainBindingSource.Filter <> "" Then filter = $"({InvoiceMainBindingSource.Filter}) AND {filter}"
+        ' From the first row, since Mono keeps a position past the end of a narrowed list.
+        InvoiceMainBindingSource.Position = 0
         InvoiceMainBindingSource.Filter = filter
         ShowCount()
     End Sub

@@ -74,6 +74,23 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub ModifiesTheInvoiceThatASearchLeavesAfterBack()
+        dialog.cmbRecordsBy.SelectedItem = "CustomerCompany"
+        dialog.cmbOperator.SelectedItem = "Equals"
+        dialog.cmbContains.Text = "Blue Sky"
+        dialog.NameListBox.SelectedIndex = 1
+        For Each narrow As Object In {dialog.tlbSearch, dialog.btnFilterList}
+            dialog.btnResetFilter.PerformClick()
+            Modify(2)
+            dialog.Button2.PerformClick()
+            narrow.PerformClick()
+            dialog.btnModify.PerformClick()
+            Assert.Equal("1002", dialog.txtInvoiceID.Text)
+            dialog.Button2.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub AddsEditsAndDeletesAnItemWithTheTotals()
         Modify(0)
         Dim grid = dialog.gridItems

@@ -51,10 +51,15 @@ Public Class frmInvoice
         If filter = "" Then
             lblStatus.Text = "Enter a value to search for."
         Else
-            ' From the first row, since Mono keeps a position past the end of a narrowed list.
-            InvoiceMainBindingSource.Position = 0
-            InvoiceMainBindingSource.Filter = filter
-            ShowCount()
+            Try
+                ' From the first row, since Mono keeps a position past the end of a narrowed list.
+                InvoiceMainBindingSource.Position = 0
+                InvoiceMainBindingSource.Filter = filter
+                ShowCount()
+            Catch ex As EvaluateException
+                ' A value that the column's type can't take, as an empty one, leaves the list as it was.
+                lblStatus.Text = "Enter a value to search for."
+            End Try
         End If
     End Sub
 

@@ -67,6 +67,8 @@ Public Class SearchTests
         Search("GrandTotal", "Less Than", "100")
         Assert.Equal("1002,1004", Search("GrandTotal", "Equals", ""))
         Assert.Equal("Enter a value to search for.", dialog.lblStatus.Text)
+        Assert.Equal("1002,1004", Search("GrandTotal", "Equals", "abc"))
+        Assert.Equal("Enter a value to search for.", dialog.lblStatus.Text)
     End Sub
 
     <Fact>

@@ -6,6 +6,9 @@ Public Class frmInvoice
     ' Set while the totals are worked out or the child rows are read, when a change of a child row needs no new totals.
     Private workingOut As Boolean
 
+    ' The search tab's filter, kept while the Invoice tab lists the shown invoice alone.
+    Private searchFilter As String
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -129,17 +132,32 @@ Public Class frmInvoice
     End Sub
 
     Private Sub tabInvoice_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabInvoice.SelectedIndexChanged
-        If tabInvoice.SelectedTab Is edit Then ShowInvoice()
+        If tabInvoice.SelectedTab Is edit Then
+            searchFilter = InvoiceMainBindingSource.Filter
+            ShowInvoice()
+        Else
+            ' What Update did not write is dropped, as the child rows are read again when an invoice is shown.
+            Dim invoice As DataRowView = InvoiceMainBindingSource.Current
+            Excel_Billing_Software_DB1DataSet.InvoiceMain.RejectChanges()
+            InvoiceMainBindingSource.Filter = searchFilter
+            If invoice IsNot Nothing Then InvoiceMainBindingSource.Position = InvoiceMainBindingSource.Find("InvoiceNo", invoice("InvoiceNo"))
+            ShowCount()
+        End If
     End Sub
 
     Private Sub Back_Click(sender As Object, e As EventArgs) Handles Button2.Click, tlbInvoice.Click
         tabInvoice.SelectedTab = search
     End Sub
 
-    ' Reads the child rows of the current invoice, and of no other.
+    ' Reads the child rows of the current invoice, and of no other. The invoice is listed alone (from the first row, as
+    ' for a search), so that new totals that move it in a sorted or filtered search list leave it current.
     Private Sub ShowInvoice()
         Dim invoice As DataRowView = InvoiceMainBindingSource.Current
         Dim invoiceNo = If(invoice?("InvoiceNo"), 0)
+        If invoice IsNot Nothing Then
+            InvoiceMainBindingSource.Position = 0
+            InvoiceMainBindingSource.Filter = $"InvoiceNo = {invoiceNo}"
+        End If
         workingOut = True
         InvoiceBodyTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoiceBody, invoiceNo)
         InvoiceFieldsTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoiceFields, invoiceNo)

@@ -67,10 +67,23 @@ Public Class InvoiceTests
     <Fact>
     Public Sub BackReturnsToTheSearchTab()
         For Each back As Object In {dialog.Button2, dialog.tlbInvoice}
-            Modify(0)
+            Modify(1)
             back.PerformClick()
             Assert.Same(dialog.search, dialog.tabInvoice.SelectedTab)
+            Assert.Equal(1002L, Invoice("InvoiceNo"))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub TheInvoiceStaysShownWhenItsTotalsTakeItOutOfTheSearchList()
+        dialog.InvoiceMainBindingSource.Filter = "PaymentStatus = 'Unpaid'"
+        Modify(0)
+        dialog.tlbPayAdd.PerformClick()
+        Type(dialog.gridPayment, "PaidAmount", "50")
+        Assert.Equal(1002L, Invoice("InvoiceNo"))
+        Assert.Equal("Paid", Invoice("PaymentStatus"))
+        dialog.Button2.PerformClick()
+        Assert.Equal("PaymentStatus = 'Unpaid'", dialog.InvoiceMainBindingSource.Filter)
     End Sub
 
     <Fact>
@@ -88,6 +101,18 @@ Public Class InvoiceTests
             Assert.Equal("1002", dialog.txtInvoiceID.Text)
             dialog.Button2.PerformClick()
         Next
+    End Sub
+
+    <Fact>
+    Public Sub LeavingAnInvoiceBeforeUpdateDropsItsTotalsWithItsRows()
+        Modify(0)
+        dialog.tlbItemAdd.PerformClick()
+        Type(dialog.gridItems, "Quantities", "3")
+        Type(dialog.gridItems, "UnitPrice", "10")
+        dialog.Button2.PerformClick()
+        Modify(0)
+        dialog.btnUpdateInvoice.PerformClick()
+        Assert.Equal(200D, CDec(Execute("SELECT SubTotal FROM InvoiceMain WHERE InvoiceNo = @p0", 1001)))
     End Sub
 
     <Fact>

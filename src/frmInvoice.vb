@@ -185,7 +185,7 @@ Public Class frmInvoice
         row("InvoiceNo") = invoice("InvoiceNo")
         If source Is InvoicePaymentBindingSource Then row("TotalPayment") = invoice("TotalBalanceDue")
         row.Table.Rows.Add(row)
-        grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(0)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(line) line.DataBoundItem.Row Is row).Cells(0)
         StartEdit(grid)
     End Sub
 

@@ -142,6 +142,14 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub AddEditsTheNewRowOfASortedGrid()
+        Modify(0)
+        dialog.gridItems.Sort(dialog.gridItems.Columns(0), ComponentModel.ListSortDirection.Ascending)
+        dialog.tlbItemAdd.PerformClick()
+        Assert.Equal(DBNull.Value, dialog.gridItems.CurrentRow.DataBoundItem("Items"))
+    End Sub
+
+    <Fact>
     Public Sub AddsAShipment()
         Modify(0)
         dialog.tlbShipAdd.PerformClick()

@@ -55,9 +55,7 @@ Public Class frmInvoice
             lblStatus.Text = "Enter a value to search for."
         Else
             Try
-                ' From the first row, since Mono keeps a position past the end of a narrowed list.
-                InvoiceMainBindingSource.Position = 0
-                InvoiceMainBindingSource.Filter = filter
+                FilterInvoices(filter)
                 ShowCount()
             Catch ex As EvaluateException
                 ' A value that the column's type can't take, as an empty one, leaves the list as it was.
@@ -112,10 +110,14 @@ Public Class frmInvoice
     Private Sub btnFilterList_Click(sender As Object, e As EventArgs) Handles btnFilterList.Click
         Dim filter = $"CustomerCompany {If(chkExclude.Checked, "<>", "=")} {Quoted(NameListBox.Text)}"
         If Not chkClearFilter.Checked AndAlso InvoiceMainBindingSource.Filter <> "" Then filter = $"({InvoiceMainBindingSource.Filter}) AND {filter}"
-        ' From the first row, since Mono keeps a position past the end of a narrowed list.
+        FilterInvoices(filter)
+        ShowCount()
+    End Sub
+
+    ' Narrows the invoice list from its first row, since Mono keeps a position past the end of a narrowed list.
+    Private Sub FilterInvoices(filter As String)
         InvoiceMainBindingSource.Position = 0
         InvoiceMainBindingSource.Filter = filter
-        ShowCount()
     End Sub
 
     Private Sub ResetFilter() Handles btnResetFilter.Click, ToolStripButton1.Click
@@ -149,15 +151,12 @@ Public Class frmInvoice
         tabInvoice.SelectedTab = search
     End Sub
 
-    ' Reads the child rows of the current invoice, and of no other. The invoice is listed alone (from the first row, as
-    ' for a search), so that new totals that move it in a sorted or filtered search list leave it current.
+    ' Reads the child rows of the current invoice, and of no other. The invoice is listed alone, so that new totals
+    ' that move it in a sorted or filtered search list leave it current.
     Private Sub ShowInvoice()
         Dim invoice As DataRowView = InvoiceMainBindingSource.Current
         Dim invoiceNo = If(invoice?("InvoiceNo"), 0)
-        If invoice IsNot Nothing Then
-            InvoiceMainBindingSource.Position = 0
-            InvoiceMainBindingSource.Filter = $"InvoiceNo = {invoiceNo}"
-        End If
+        If invoice IsNot Nothing Then FilterInvoices($"InvoiceNo = {invoiceNo}")
         workingOut = True
         InvoiceBodyTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoiceBody, invoiceNo)
         InvoiceFieldsTableAdapter.FillByInvoiceNo(Excel_Billing_Software_DB1DataSet.InvoiceFields, invoiceNo)

@@ -1101,6 +1101,7 @@ Partial Class frmInvoice
         Me.txtInvoiceID.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceMainBindingSource, "InvoiceNo", True))
         resources.ApplyResources(Me.txtInvoiceID, "txtInvoiceID")
         Me.txtInvoiceID.Name = "txtInvoiceID"
+        Me.txtInvoiceID.ReadOnly = True
         '
         'txtCompany
         '

@@ -221,6 +221,22 @@ Public Class InvoiceTests
         Assert.Equal(Execute("SELECT MAX(ID) FROM InvoiceBody"), dialog.gridItems.Rows(2).DataBoundItem("ID"))
     End Sub
 
+    ' Invoice No ties the invoice to its rows: it takes no typing, so Update neither parts them nor meets a used number.
+    <Fact>
+    Public Sub InvoiceNoTakesNoTyping()
+        Modify(1)
+        dialog.txtInvoiceID.Focus()
+        dialog.txtInvoiceID.SelectAll()
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each key In "1001"
+            wndProc.Invoke(dialog.txtInvoiceID, {Message.Create(dialog.txtInvoiceID.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+        Next
+        dialog.btnUpdateInvoice.Focus()
+        dialog.btnUpdateInvoice.PerformClick()
+        Assert.Equal(1002L, Invoice("InvoiceNo"))
+        Assert.Equal("Service", Cells(dialog.gridItems, "ItemsDataGridViewTextBoxColumn"))
+    End Sub
+
     <Fact>
     Public Sub ADeletedRowIsGoneFromTheDatabaseAfterUpdate()
         Modify(0)

@@ -204,7 +204,9 @@ Public Class frmInvoice
     End Sub
 
     Private Sub DeleteRow_Click(sender As Object, e As EventArgs) Handles tlbItemDel.Click, tlbShipDel.Click, tlbPayDel.Click, tlbFieldDel.Click
-        Dim source As BindingSource = GridOf(sender).DataSource
+        Dim grid = GridOf(sender), source As BindingSource = grid.DataSource
+        ' The typing in the row ends first: Mono leaves the grid's current cell on a row that is removed while edited.
+        grid.CancelEdit()
         If source.Current IsNot Nothing Then source.RemoveCurrent()
     End Sub
 

@@ -139,6 +139,12 @@ Public Class InvoiceTests
         dialog.tlbItemDel.PerformClick()
         Assert.Equal("Gadget,Bolt", Cells(grid, "ItemsDataGridViewTextBoxColumn"))
         Assert.Equal(130D, Invoice("SubTotal"))
+
+        grid.CurrentCell = grid.Rows(1).Cells(0)
+        dialog.tlbItemEdit.PerformClick()
+        dialog.tlbItemDel.PerformClick()
+        dialog.tlbItemEdit.PerformClick()
+        Assert.Equal("Gadget", Cells(grid, "ItemsDataGridViewTextBoxColumn"))
     End Sub
 
     <Fact>

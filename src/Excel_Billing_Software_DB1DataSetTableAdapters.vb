@@ -56,7 +56,7 @@ Namespace Excel_Billing_Software_DB1DataSetTableAdapters
     Public Class PaymentModeTableAdapter : Inherits SqliteTableAdapter : End Class
     Public Class ShipmentModeTableAdapter : Inherits SqliteTableAdapter : End Class
 
-    ' Adapters of tables that no job of this dialog uses: the designer names them in TableAdapterManager.
+    ' Adapters of tables that this dialog does not use: the designer names them in TableAdapterManager.
     Public Class CurrencyTableAdapter : End Class
     Public Class DefaultsTableAdapter : End Class
     Public Class defaultUserTableAdapter : End Class

@@ -23,10 +23,6 @@ Namespace Excel_Billing_Software_DB1DataSetTableAdapters
             End Using
         End Function
 
-        Public Function Update(table As DataTable) As Integer
-            Return Update(table.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted))
-        End Function
-
         Public Function Update(rows() As DataRow) As Integer
             Using adapter As New SqliteDataAdapter("SELECT * FROM " & TableName, ConnectionString),
                   builder As New SqliteCommandBuilder(adapter)
